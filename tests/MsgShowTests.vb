@@ -27,12 +27,21 @@ Public Class MsgShowTests
     End Sub
 
     <Fact>
-    Public Sub TheProgramStartsWithTheReminderAsItsWindow()
-        Dim Program = Diagnostics.Process.Start("mono", """" & GetType(MsgShow).Assembly.Location & """ alarm.wav ""Time to go""")
+    Public Sub TheProgramStartsWithTheReminderFromItsCommandLineAndEndsWhenItCloses()
+        Dim Shown As String = Nothing
+        Dim Dismiss As EventHandler = Sub()
+                                          For Each Form As Form In Application.OpenForms
+                                              Shown = Form.Controls("Label1").Text
+                                              CType(Form.Controls("Button1"), Button).PerformClick()
+                                              Exit For
+                                          Next
+                                      End Sub
+        AddHandler Application.Idle, Dismiss
         Try
-            Assert.False(Program.WaitForExit(5000))
+            GetType(MsgShow).Assembly.EntryPoint.Invoke(Nothing, {New String() {"alarm.wav", "Time to go"}})
         Finally
-            If Not Program.HasExited Then Program.Kill()
+            RemoveHandler Application.Idle, Dismiss
         End Try
+        Assert.Equal("Time to go", Shown)
     End Sub
 End Class
